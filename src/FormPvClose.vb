@@ -1,0 +1,3 @@
+Public Class FormPvClose
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class FormPvOpen
+    Inherits System.Windows.Forms.Form
+End Class
