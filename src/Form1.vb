@@ -7,14 +7,14 @@ Imports OfficeOpenXml
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Dim Ign1Rpm As ClassDrawIgnMap
-    Dim Ign1AngleCh1 As ClassDrawIgnMap
-    Dim Ign1AngleCh2 As ClassDrawIgnMap
-    Dim Ign1AngleCh3 As ClassDrawIgnMap
-    Dim Ign2Rpm As ClassDrawIgnMap
-    Dim Ign2AngleCh1 As ClassDrawIgnMap
-    Dim Ign2AngleCh2 As ClassDrawIgnMap
-    Dim Ign2AngleCh3 As ClassDrawIgnMap
+    Friend Ign1Rpm As ClassDrawIgnMap
+    Friend Ign1AngleCh1 As ClassDrawIgnMap
+    Friend Ign1AngleCh2 As ClassDrawIgnMap
+    Friend Ign1AngleCh3 As ClassDrawIgnMap
+    Friend Ign2Rpm As ClassDrawIgnMap
+    Friend Ign2AngleCh1 As ClassDrawIgnMap
+    Friend Ign2AngleCh2 As ClassDrawIgnMap
+    Friend Ign2AngleCh3 As ClassDrawIgnMap
     Private WithEvents printDocument1 As New Printing.PrintDocument
     Dim pageSetupDialog1 As New PageSetupDialog()
     Dim strFilename As String = ""
