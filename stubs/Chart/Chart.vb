@@ -21,11 +21,12 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     End Enum
 
     Public Class DataPoint
-        Friend ReadOnly X, Y As Double
+        Public ReadOnly XValue As Double
+        Public ReadOnly YValues As Double()
 
         Public Sub New(x As Double, y As Double)
-            Me.X = x
-            Me.Y = y
+            XValue = x
+            YValues = {y}
         End Sub
     End Class
 
@@ -206,8 +207,8 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Dim xLo = Double.MaxValue, xHi = Double.MinValue, yLo = Double.MaxValue, yHi = Double.MinValue
             For Each s In Series
                 For Each p In s.Points
-                    xLo = Math.Min(xLo, p.X) : xHi = Math.Max(xHi, p.X)
-                    yLo = Math.Min(yLo, p.Y) : yHi = Math.Max(yHi, p.Y)
+                    xLo = Math.Min(xLo, p.XValue) : xHi = Math.Max(xHi, p.XValue)
+                    yLo = Math.Min(yLo, p.YValues(0)) : yHi = Math.Max(yHi, p.YValues(0))
                 Next
             Next
             Dim xStep, yStep As Double
@@ -224,8 +225,8 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                     If s.Points.Count < 2 Then Continue For
                     Dim pts(s.Points.Count - 1) As PointF
                     For i = 0 To pts.Length - 1
-                        pts(i) = New PointF(Place(s.Points(i).X, xLo, xHi, plot, True),
-                                            Place(s.Points(i).Y, yLo, yHi, plot, False))
+                        pts(i) = New PointF(Place(s.Points(i).XValue, xLo, xHi, plot, True),
+                                            Place(s.Points(i).YValues(0), yLo, yHi, plot, False))
                     Next
                     Using pen As New Pen(s.Color, s.BorderWidth)
                         g.DrawLines(pen, pts)

@@ -10,7 +10,8 @@
  *   - device code 0x1B2 and firmware version 1.3.
  *   - 1024 bytes of live data, from the hex text in FTD2XX_STUB_DATA ("0BB800FA" gives 0x0B,
  *     0xB8, 0x00, 0xFA at addresses 0 to 3), zeros elsewhere and when it is not set.
- * When FTD2XX_STUB_ABSENT is set, FT_Open fails as with no adapter plugged in. Each apply and
+ * When FTD2XX_STUB_ABSENT is set, FT_Open fails as with no adapter plugged in, and FT_GetStatus
+ * fails as with an adapter pulled out. Each apply and
  * each command received prints one line to stderr.
  *
  * FT_Write hands the bytes to the unit, which queues its answers. FT_Read returns the queued
@@ -31,6 +32,7 @@ typedef unsigned int DWORD;
 #define FT_INVALID_HANDLE 1
 #define FT_DEVICE_NOT_FOUND 2
 #define FT_DEVICE_NOT_OPENED 3
+#define FT_IO_ERROR 4
 #define FT_INVALID_PARAMETER 6
 
 #define FT_PURGE_RX 1
@@ -310,6 +312,8 @@ FT_STATUS FT_GetStatus(FT_HANDLE ftHandle, DWORD *lpdwAmountInRxQueue,
 {
     if (!valid(ftHandle))
         return FT_INVALID_HANDLE;
+    if (getenv("FTD2XX_STUB_ABSENT") != NULL)
+        return FT_IO_ERROR;
     if (lpdwAmountInRxQueue != NULL)
         *lpdwAmountInRxQueue = (DWORD)unit.out_len;
     if (lpdwAmountInTxQueue != NULL)

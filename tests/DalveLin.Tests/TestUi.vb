@@ -39,3 +39,26 @@ Friend Class DialogAnswer
         ticker.Dispose()
     End Sub
 End Class
+
+Friend Module TestUi
+
+    ''' <summary>
+    ''' The program's main window, Form1's default instance that the modules use, shown once.
+    ''' </summary>
+    Friend Function MainForm() As DalveLin.Form1
+        MainForm = DalveLin.My.MyProject.Forms.Form1
+        MainForm.Show()
+    End Function
+
+    ''' <summary>
+    ''' Runs the message loop, and with it the program's timers, until cond holds or ms pass.
+    ''' </summary>
+    Friend Function PumpUntil(ByVal cond As Func(Of Boolean), Optional ByVal ms As Integer = 5000) As Boolean
+        Dim watch = Diagnostics.Stopwatch.StartNew()
+        Do Until cond() OrElse watch.ElapsedMilliseconds > ms
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Return cond()
+    End Function
+End Module
