@@ -247,9 +247,11 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         End Sub
 
         ' Sets lo..hi from the axis's Minimum and Maximum or, where those are NaN, from the points'
-        ' range widened to whole grid steps; gridStep is the axis's Interval or a 1, 2 or 5 step.
+        ' range, started from zero and widened to whole grid steps with one step above the highest
+        ' point; gridStep is the axis's Interval or a 1, 2 or 5 step.
         Private Shared Sub FitAxis(axis As Axis, ByRef lo As Double, ByRef hi As Double, ByRef gridStep As Double)
             If lo > hi Then lo = 0 : hi = 1
+            lo = Math.Min(lo, 0)
             If Not Double.IsNaN(axis.Minimum) Then lo = axis.Minimum
             If Not Double.IsNaN(axis.Maximum) Then hi = axis.Maximum
             If hi <= lo Then hi = lo + 1
@@ -260,7 +262,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                 If ratio < 2 Then gridStep /= 5 Else If ratio < 5 Then gridStep /= 2
             End If
             If Double.IsNaN(axis.Minimum) Then lo = Math.Floor(lo / gridStep) * gridStep
-            If Double.IsNaN(axis.Maximum) Then hi = Math.Ceiling(hi / gridStep) * gridStep
+            If Double.IsNaN(axis.Maximum) Then hi = (Math.Floor(hi / gridStep) + 1) * gridStep
         End Sub
 
         ' Draws one axis's grid lines, labels and axis line: vertical lines with labels below for X,
