@@ -4,10 +4,6 @@ Public Class FileTests
 
     Private ReadOnly file As String = IO.Path.Combine(IO.Path.GetTempPath(), "dalvelin-test.zee")
 
-    Private Shared Function Angle(ByVal row As ClassDrawIgnMap, ByVal point As Integer) As NumericUpDown
-        Return DirectCast(row.Angle(point), NumericUpDown)
-    End Function
-
     <Fact>
     Public Sub SaveThenOpenGivesBackTheFields()
         Dim f = MainForm()

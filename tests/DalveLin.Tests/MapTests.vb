@@ -2,10 +2,6 @@ Imports DalveLin
 
 Public Class MapTests
 
-    Private Shared Function Angle(ByVal row As ClassDrawIgnMap, ByVal point As Integer) As NumericUpDown
-        Return DirectCast(row.Angle(point), NumericUpDown)
-    End Function
-
     Private Shared Sub Fill(ByVal row As ClassDrawIgnMap, ByVal value As Decimal)
         For i = 1 To 20
             Angle(row, i).Value = value

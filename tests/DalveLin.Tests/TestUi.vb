@@ -51,6 +51,13 @@ Friend Module TestUi
     End Function
 
     ''' <summary>
+    ''' Angle box point, 1 to 20, of a map row.
+    ''' </summary>
+    Friend Function Angle(ByVal row As DalveLin.ClassDrawIgnMap, ByVal point As Integer) As NumericUpDown
+        Return DirectCast(row.Angle(point), NumericUpDown)
+    End Function
+
+    ''' <summary>
     ''' Runs the message loop, and with it the program's timers, until cond holds or ms pass.
     ''' </summary>
     Friend Function PumpUntil(ByVal cond As Func(Of Boolean), Optional ByVal ms As Integer = 5000) As Boolean

@@ -37,14 +37,14 @@ Public Class UnitTests
         Assert.True(PumpUntil(Function() f.ButtonProgram.Enabled))
         f.LabelDescription.Text = "bench unit"
         f.StaticAngle.Value = 12.5D
-        DirectCast(f.Ign2AngleCh3.Angle(20), NumericUpDown).Value = 42.4D
+        Angle(f.Ign2AngleCh3, 20).Value = 42.4D
         Dim written = CollectCalibration()
         f.ButtonProgram.PerformClick()
         Assert.Equal("ok", f.LabelProgram.Text)
 
         f.LabelDescription.Text = ""
         f.StaticAngle.Value = 1D
-        DirectCast(f.Ign2AngleCh3.Angle(20), NumericUpDown).Value = 1D
+        Angle(f.Ign2AngleCh3, 20).Value = 1D
         f.ButtonRead.PerformClick()
         Assert.Equal("ok", f.LabelRead.Text)
         Assert.Equal("bench unit      ", f.LabelDescription.Text)
