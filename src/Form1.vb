@@ -24,6 +24,7 @@ Partial Public Class Form1
         ' Byte(256) gives 257 elements, indices 0 to 256.
         rxData = New Byte(256) {}
         InitializeComponent()
+        initPageSetupDialog()
     End Sub
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

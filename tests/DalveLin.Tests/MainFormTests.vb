@@ -49,6 +49,19 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Public Sub PrintingAMapWithoutPageSetupSendsAPageToThePrinter()
+        Dim f = MainForm()
+        Dim folder = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim pdfs = Function() If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder, "*.pdf").Length, 0)
+        Dim before = pdfs()
+        Using New DialogAnswer()
+            f.PrintIgnitionMap2ToolStripMenuItem.PerformClick()
+        End Using
+        Assert.Same(f.TabIgnMap2, f.TabControl.SelectedTab)
+        Assert.True(PumpUntil(Function() pdfs() > before, 60000))
+    End Sub
+
+    <Fact>
     Public Sub AboutShowsTheVersion()
         Dim a = DalveLin.My.MyProject.Forms.FormAbout
         a.Show()

@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Answers the modal dialogs that the program opens while a test runs: a file dialog gets the
-''' path typed into its name box and its Open or Save button pressed, and a message box is
-''' counted and closed.
+''' path typed into its name box and its Open or Save button pressed, the print dialog gets OK,
+''' and a message box is counted and closed.
 ''' </summary>
 Friend Class DialogAnswer
     Implements IDisposable
@@ -20,6 +20,8 @@ Friend Class DialogAnswer
             If f.GetType().Name = "MessageBoxForm" Then
                 Messages += 1
                 f.Close()
+            ElseIf f.Text = "Print" AndAlso f.AcceptButton IsNot Nothing Then
+                f.AcceptButton.PerformClick()
             ElseIf path IsNot Nothing Then
                 Dim name = FindControls(f).OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
                 Dim button = FindControls(f).OfType(Of Button).FirstOrDefault(Function(b) b.Text = "Open" OrElse b.Text = "Save" OrElse b.Text = "&Open" OrElse b.Text = "&Save")
