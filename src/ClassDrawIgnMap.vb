@@ -302,7 +302,7 @@ Public Class ClassDrawIgnMap
             If i = 2 Then num.Value = New Decimal(40)
             If i = 3 Then num.Value = New Decimal(50)
             If i = 4 Then num.Value = New Decimal(60)
-            If i = 5 Then num.Value = New Decimal(50)
+            If i = 5 Then num.Value = New Decimal(65)
             If i = 6 Then num.Value = New Decimal(70)
             If i = 7 Then num.Value = New Decimal(100)
 

@@ -168,9 +168,14 @@ Partial Public Class Form1
 
         ' Everything after the first ':' is the calibration text, so "PDCIS-32T;V:0A1B" leaves
         ' "0A1B".
-        While Not (wr_text.Substring(ii, 1) = ":")
-            ii += 1
-        End While
+        Try
+            While Not (wr_text.Substring(ii, 1) = ":")
+                ii += 1
+            End While
+        Catch
+            MsgBox("Incompatible data!", MsgBoxStyle.OkOnly, "Error!")
+            Exit Sub
+        End Try
 
         wr_text = wr_text.Substring(ii + 1, wr_text.Length - (ii + 1))
         device_mod.ShowCalibration(wr_text)
@@ -782,9 +787,12 @@ updateStatus:
 
         Dim myGraphics As Graphics = Me.CreateGraphics()
         Dim s As Size = Me.Size
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
         memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage)
         memoryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, s)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
     End Sub
 
     Private Sub printDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles printDocument1.PrintPage

@@ -144,7 +144,7 @@ Repeat1:
         LabelIgnAngle3.Text = Format(temp, "0.0")
 
         If ExitButton = 1 Then
-            GoTo ComError1
+            GoTo ComError
         End If
 
         Timer1.Enabled = True
