@@ -244,11 +244,11 @@ Partial Class Form1
         Me.ButtonIgn1Minus = New System.Windows.Forms.Button()
         Me.Label384 = New System.Windows.Forms.Label()
         Me.ButtonIgn1Plus = New System.Windows.Forms.Button()
-        Me.CopyUpMap1_1to2 = New System.Windows.Forms.Button()
+        Me.CopyUpMap1_3to2 = New System.Windows.Forms.Button()
         Me.CopyMap1ToMap2 = New System.Windows.Forms.Button()
-        Me.CopyUpMap1_4to5 = New System.Windows.Forms.Button()
-        Me.CopyDownMap1_4to3 = New System.Windows.Forms.Button()
-        Me.CopyDownMap1_5to4 = New System.Windows.Forms.Button()
+        Me.CopyUpMap1_2to1 = New System.Windows.Forms.Button()
+        Me.CopyDownMap1_2to3 = New System.Windows.Forms.Button()
+        Me.CopyDownMap1_1to2 = New System.Windows.Forms.Button()
         Me.TabControl = New System.Windows.Forms.TabControl()
         Me.TabIgnMap2 = New System.Windows.Forms.TabPage()
         Me.GroupBoxIgnMap2 = New System.Windows.Forms.GroupBox()
@@ -268,11 +268,11 @@ Partial Class Form1
         Me.ButtonIgn2Minus = New System.Windows.Forms.Button()
         Me.Label35 = New System.Windows.Forms.Label()
         Me.ButtonIgn2Plus = New System.Windows.Forms.Button()
-        Me.CopyMap2ToMap2 = New System.Windows.Forms.Button()
-        Me.CopyUpMap2_3to4 = New System.Windows.Forms.Button()
-        Me.CopyUpMap2_4to5 = New System.Windows.Forms.Button()
-        Me.CopyDownMap2_3to2 = New System.Windows.Forms.Button()
-        Me.CopyDownMap2_5to4 = New System.Windows.Forms.Button()
+        Me.CopyMap2ToMap1 = New System.Windows.Forms.Button()
+        Me.CopyUpMap2_3to2 = New System.Windows.Forms.Button()
+        Me.CopyUpMap2_2to1 = New System.Windows.Forms.Button()
+        Me.CopyDownMap2_2to3 = New System.Windows.Forms.Button()
+        Me.CopyDownMap2_1to2 = New System.Windows.Forms.Button()
         Me.PrintDialog1 = New System.Windows.Forms.PrintDialog()
         Me.MenuStrip1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
@@ -2647,11 +2647,11 @@ Partial Class Form1
         Me.GroupBoxIgnMap1.Controls.Add(Me.ButtonIgn1Minus)
         Me.GroupBoxIgnMap1.Controls.Add(Me.Label384)
         Me.GroupBoxIgnMap1.Controls.Add(Me.ButtonIgn1Plus)
-        Me.GroupBoxIgnMap1.Controls.Add(Me.CopyUpMap1_1to2)
+        Me.GroupBoxIgnMap1.Controls.Add(Me.CopyUpMap1_3to2)
         Me.GroupBoxIgnMap1.Controls.Add(Me.CopyMap1ToMap2)
-        Me.GroupBoxIgnMap1.Controls.Add(Me.CopyUpMap1_4to5)
-        Me.GroupBoxIgnMap1.Controls.Add(Me.CopyDownMap1_4to3)
-        Me.GroupBoxIgnMap1.Controls.Add(Me.CopyDownMap1_5to4)
+        Me.GroupBoxIgnMap1.Controls.Add(Me.CopyUpMap1_2to1)
+        Me.GroupBoxIgnMap1.Controls.Add(Me.CopyDownMap1_2to3)
+        Me.GroupBoxIgnMap1.Controls.Add(Me.CopyDownMap1_1to2)
         Me.GroupBoxIgnMap1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.GroupBoxIgnMap1.Location = New System.Drawing.Point(3, 6)
         Me.GroupBoxIgnMap1.Name = "GroupBoxIgnMap1"
@@ -2846,16 +2846,16 @@ Partial Class Form1
         Me.ButtonIgn1Plus.TabIndex = 606
         Me.ButtonIgn1Plus.UseVisualStyleBackColor = True
         '
-        'CopyUpMap1_1to2
+        'CopyUpMap1_3to2
         '
-        Me.CopyUpMap1_1to2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.CopyUpMap1_1to2.Image = CType(resources.GetObject("CopyUpMap1_1to2.Image"), System.Drawing.Image)
-        Me.CopyUpMap1_1to2.Location = New System.Drawing.Point(1115, 114)
-        Me.CopyUpMap1_1to2.Margin = New System.Windows.Forms.Padding(1)
-        Me.CopyUpMap1_1to2.Name = "CopyUpMap1_1to2"
-        Me.CopyUpMap1_1to2.Size = New System.Drawing.Size(18, 18)
-        Me.CopyUpMap1_1to2.TabIndex = 605
-        Me.CopyUpMap1_1to2.UseVisualStyleBackColor = True
+        Me.CopyUpMap1_3to2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.CopyUpMap1_3to2.Image = CType(resources.GetObject("CopyUpMap1_3to2.Image"), System.Drawing.Image)
+        Me.CopyUpMap1_3to2.Location = New System.Drawing.Point(1115, 114)
+        Me.CopyUpMap1_3to2.Margin = New System.Windows.Forms.Padding(1)
+        Me.CopyUpMap1_3to2.Name = "CopyUpMap1_3to2"
+        Me.CopyUpMap1_3to2.Size = New System.Drawing.Size(18, 18)
+        Me.CopyUpMap1_3to2.TabIndex = 605
+        Me.CopyUpMap1_3to2.UseVisualStyleBackColor = True
         '
         'CopyMap1ToMap2
         '
@@ -2865,38 +2865,38 @@ Partial Class Form1
         Me.CopyMap1ToMap2.TabIndex = 187
         Me.CopyMap1ToMap2.UseVisualStyleBackColor = True
         '
-        'CopyUpMap1_4to5
+        'CopyUpMap1_2to1
         '
-        Me.CopyUpMap1_4to5.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.CopyUpMap1_4to5.Image = CType(resources.GetObject("CopyUpMap1_4to5.Image"), System.Drawing.Image)
-        Me.CopyUpMap1_4to5.Location = New System.Drawing.Point(1115, 97)
-        Me.CopyUpMap1_4to5.Margin = New System.Windows.Forms.Padding(1)
-        Me.CopyUpMap1_4to5.Name = "CopyUpMap1_4to5"
-        Me.CopyUpMap1_4to5.Size = New System.Drawing.Size(18, 18)
-        Me.CopyUpMap1_4to5.TabIndex = 602
-        Me.CopyUpMap1_4to5.UseVisualStyleBackColor = True
+        Me.CopyUpMap1_2to1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.CopyUpMap1_2to1.Image = CType(resources.GetObject("CopyUpMap1_2to1.Image"), System.Drawing.Image)
+        Me.CopyUpMap1_2to1.Location = New System.Drawing.Point(1115, 97)
+        Me.CopyUpMap1_2to1.Margin = New System.Windows.Forms.Padding(1)
+        Me.CopyUpMap1_2to1.Name = "CopyUpMap1_2to1"
+        Me.CopyUpMap1_2to1.Size = New System.Drawing.Size(18, 18)
+        Me.CopyUpMap1_2to1.TabIndex = 602
+        Me.CopyUpMap1_2to1.UseVisualStyleBackColor = True
         '
-        'CopyDownMap1_4to3
+        'CopyDownMap1_2to3
         '
-        Me.CopyDownMap1_4to3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.CopyDownMap1_4to3.Image = My.Resources.Resources.arrowDown1
-        Me.CopyDownMap1_4to3.Location = New System.Drawing.Point(1099, 97)
-        Me.CopyDownMap1_4to3.Margin = New System.Windows.Forms.Padding(1)
-        Me.CopyDownMap1_4to3.Name = "CopyDownMap1_4to3"
-        Me.CopyDownMap1_4to3.Size = New System.Drawing.Size(18, 18)
-        Me.CopyDownMap1_4to3.TabIndex = 596
-        Me.CopyDownMap1_4to3.UseVisualStyleBackColor = True
+        Me.CopyDownMap1_2to3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.CopyDownMap1_2to3.Image = My.Resources.Resources.arrowDown1
+        Me.CopyDownMap1_2to3.Location = New System.Drawing.Point(1099, 97)
+        Me.CopyDownMap1_2to3.Margin = New System.Windows.Forms.Padding(1)
+        Me.CopyDownMap1_2to3.Name = "CopyDownMap1_2to3"
+        Me.CopyDownMap1_2to3.Size = New System.Drawing.Size(18, 18)
+        Me.CopyDownMap1_2to3.TabIndex = 596
+        Me.CopyDownMap1_2to3.UseVisualStyleBackColor = True
         '
-        'CopyDownMap1_5to4
+        'CopyDownMap1_1to2
         '
-        Me.CopyDownMap1_5to4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.CopyDownMap1_5to4.Image = My.Resources.Resources.arrowDown1
-        Me.CopyDownMap1_5to4.Location = New System.Drawing.Point(1099, 79)
-        Me.CopyDownMap1_5to4.Margin = New System.Windows.Forms.Padding(1)
-        Me.CopyDownMap1_5to4.Name = "CopyDownMap1_5to4"
-        Me.CopyDownMap1_5to4.Size = New System.Drawing.Size(18, 18)
-        Me.CopyDownMap1_5to4.TabIndex = 595
-        Me.CopyDownMap1_5to4.UseVisualStyleBackColor = True
+        Me.CopyDownMap1_1to2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.CopyDownMap1_1to2.Image = My.Resources.Resources.arrowDown1
+        Me.CopyDownMap1_1to2.Location = New System.Drawing.Point(1099, 79)
+        Me.CopyDownMap1_1to2.Margin = New System.Windows.Forms.Padding(1)
+        Me.CopyDownMap1_1to2.Name = "CopyDownMap1_1to2"
+        Me.CopyDownMap1_1to2.Size = New System.Drawing.Size(18, 18)
+        Me.CopyDownMap1_1to2.TabIndex = 595
+        Me.CopyDownMap1_1to2.UseVisualStyleBackColor = True
         '
         'TabControl
         '
@@ -2933,11 +2933,11 @@ Partial Class Form1
         Me.GroupBoxIgnMap2.Controls.Add(Me.ButtonIgn2Minus)
         Me.GroupBoxIgnMap2.Controls.Add(Me.Label35)
         Me.GroupBoxIgnMap2.Controls.Add(Me.ButtonIgn2Plus)
-        Me.GroupBoxIgnMap2.Controls.Add(Me.CopyMap2ToMap2)
-        Me.GroupBoxIgnMap2.Controls.Add(Me.CopyUpMap2_3to4)
-        Me.GroupBoxIgnMap2.Controls.Add(Me.CopyUpMap2_4to5)
-        Me.GroupBoxIgnMap2.Controls.Add(Me.CopyDownMap2_3to2)
-        Me.GroupBoxIgnMap2.Controls.Add(Me.CopyDownMap2_5to4)
+        Me.GroupBoxIgnMap2.Controls.Add(Me.CopyMap2ToMap1)
+        Me.GroupBoxIgnMap2.Controls.Add(Me.CopyUpMap2_3to2)
+        Me.GroupBoxIgnMap2.Controls.Add(Me.CopyUpMap2_2to1)
+        Me.GroupBoxIgnMap2.Controls.Add(Me.CopyDownMap2_2to3)
+        Me.GroupBoxIgnMap2.Controls.Add(Me.CopyDownMap2_1to2)
         Me.GroupBoxIgnMap2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.GroupBoxIgnMap2.Location = New System.Drawing.Point(3, 6)
         Me.GroupBoxIgnMap2.Name = "GroupBoxIgnMap2"
@@ -3132,57 +3132,57 @@ Partial Class Form1
         Me.ButtonIgn2Plus.TabIndex = 619
         Me.ButtonIgn2Plus.UseVisualStyleBackColor = True
         '
-        'CopyMap2ToMap2
+        'CopyMap2ToMap1
         '
-        Me.CopyMap2ToMap2.Location = New System.Drawing.Point(154, 16)
-        Me.CopyMap2ToMap2.Name = "CopyMap2ToMap2"
-        Me.CopyMap2ToMap2.Size = New System.Drawing.Size(NrOfControls, NrOfControls)
-        Me.CopyMap2ToMap2.TabIndex = 187
-        Me.CopyMap2ToMap2.UseVisualStyleBackColor = True
+        Me.CopyMap2ToMap1.Location = New System.Drawing.Point(154, 16)
+        Me.CopyMap2ToMap1.Name = "CopyMap2ToMap1"
+        Me.CopyMap2ToMap1.Size = New System.Drawing.Size(NrOfControls, NrOfControls)
+        Me.CopyMap2ToMap1.TabIndex = 187
+        Me.CopyMap2ToMap1.UseVisualStyleBackColor = True
         '
-        'CopyUpMap2_3to4
+        'CopyUpMap2_3to2
         '
-        Me.CopyUpMap2_3to4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.CopyUpMap2_3to4.Image = CType(resources.GetObject("CopyUpMap2_3to4.Image"), System.Drawing.Image)
-        Me.CopyUpMap2_3to4.Location = New System.Drawing.Point(1115, 114)
-        Me.CopyUpMap2_3to4.Margin = New System.Windows.Forms.Padding(1)
-        Me.CopyUpMap2_3to4.Name = "CopyUpMap2_3to4"
-        Me.CopyUpMap2_3to4.Size = New System.Drawing.Size(18, 18)
-        Me.CopyUpMap2_3to4.TabIndex = 616
-        Me.CopyUpMap2_3to4.UseVisualStyleBackColor = True
+        Me.CopyUpMap2_3to2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.CopyUpMap2_3to2.Image = CType(resources.GetObject("CopyUpMap2_3to2.Image"), System.Drawing.Image)
+        Me.CopyUpMap2_3to2.Location = New System.Drawing.Point(1115, 114)
+        Me.CopyUpMap2_3to2.Margin = New System.Windows.Forms.Padding(1)
+        Me.CopyUpMap2_3to2.Name = "CopyUpMap2_3to2"
+        Me.CopyUpMap2_3to2.Size = New System.Drawing.Size(18, 18)
+        Me.CopyUpMap2_3to2.TabIndex = 616
+        Me.CopyUpMap2_3to2.UseVisualStyleBackColor = True
         '
-        'CopyUpMap2_4to5
+        'CopyUpMap2_2to1
         '
-        Me.CopyUpMap2_4to5.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.CopyUpMap2_4to5.Image = CType(resources.GetObject("CopyUpMap2_4to5.Image"), System.Drawing.Image)
-        Me.CopyUpMap2_4to5.Location = New System.Drawing.Point(1115, 97)
-        Me.CopyUpMap2_4to5.Margin = New System.Windows.Forms.Padding(1)
-        Me.CopyUpMap2_4to5.Name = "CopyUpMap2_4to5"
-        Me.CopyUpMap2_4to5.Size = New System.Drawing.Size(18, 18)
-        Me.CopyUpMap2_4to5.TabIndex = 615
-        Me.CopyUpMap2_4to5.UseVisualStyleBackColor = True
+        Me.CopyUpMap2_2to1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.CopyUpMap2_2to1.Image = CType(resources.GetObject("CopyUpMap2_2to1.Image"), System.Drawing.Image)
+        Me.CopyUpMap2_2to1.Location = New System.Drawing.Point(1115, 97)
+        Me.CopyUpMap2_2to1.Margin = New System.Windows.Forms.Padding(1)
+        Me.CopyUpMap2_2to1.Name = "CopyUpMap2_2to1"
+        Me.CopyUpMap2_2to1.Size = New System.Drawing.Size(18, 18)
+        Me.CopyUpMap2_2to1.TabIndex = 615
+        Me.CopyUpMap2_2to1.UseVisualStyleBackColor = True
         '
-        'CopyDownMap2_3to2
+        'CopyDownMap2_2to3
         '
-        Me.CopyDownMap2_3to2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.CopyDownMap2_3to2.Image = My.Resources.Resources.arrowDown1
-        Me.CopyDownMap2_3to2.Location = New System.Drawing.Point(1099, 97)
-        Me.CopyDownMap2_3to2.Margin = New System.Windows.Forms.Padding(1)
-        Me.CopyDownMap2_3to2.Name = "CopyDownMap2_3to2"
-        Me.CopyDownMap2_3to2.Size = New System.Drawing.Size(18, 18)
-        Me.CopyDownMap2_3to2.TabIndex = 610
-        Me.CopyDownMap2_3to2.UseVisualStyleBackColor = True
+        Me.CopyDownMap2_2to3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.CopyDownMap2_2to3.Image = My.Resources.Resources.arrowDown1
+        Me.CopyDownMap2_2to3.Location = New System.Drawing.Point(1099, 97)
+        Me.CopyDownMap2_2to3.Margin = New System.Windows.Forms.Padding(1)
+        Me.CopyDownMap2_2to3.Name = "CopyDownMap2_2to3"
+        Me.CopyDownMap2_2to3.Size = New System.Drawing.Size(18, 18)
+        Me.CopyDownMap2_2to3.TabIndex = 610
+        Me.CopyDownMap2_2to3.UseVisualStyleBackColor = True
         '
-        'CopyDownMap2_5to4
+        'CopyDownMap2_1to2
         '
-        Me.CopyDownMap2_5to4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.CopyDownMap2_5to4.Image = My.Resources.Resources.arrowDown1
-        Me.CopyDownMap2_5to4.Location = New System.Drawing.Point(1099, 79)
-        Me.CopyDownMap2_5to4.Margin = New System.Windows.Forms.Padding(1)
-        Me.CopyDownMap2_5to4.Name = "CopyDownMap2_5to4"
-        Me.CopyDownMap2_5to4.Size = New System.Drawing.Size(18, 18)
-        Me.CopyDownMap2_5to4.TabIndex = 608
-        Me.CopyDownMap2_5to4.UseVisualStyleBackColor = True
+        Me.CopyDownMap2_1to2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.CopyDownMap2_1to2.Image = My.Resources.Resources.arrowDown1
+        Me.CopyDownMap2_1to2.Location = New System.Drawing.Point(1099, 79)
+        Me.CopyDownMap2_1to2.Margin = New System.Windows.Forms.Padding(1)
+        Me.CopyDownMap2_1to2.Name = "CopyDownMap2_1to2"
+        Me.CopyDownMap2_1to2.Size = New System.Drawing.Size(18, 18)
+        Me.CopyDownMap2_1to2.TabIndex = 608
+        Me.CopyDownMap2_1to2.UseVisualStyleBackColor = True
         '
         'PrintDialog1
         '

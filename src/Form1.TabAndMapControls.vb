@@ -58,11 +58,11 @@ Partial Public Class Form1
     Friend WithEvents ButtonIgn1Minus As System.Windows.Forms.Button
     Friend WithEvents Label384 As System.Windows.Forms.Label
     Friend WithEvents ButtonIgn1Plus As System.Windows.Forms.Button
-    Friend WithEvents CopyUpMap1_1to2 As System.Windows.Forms.Button
+    Friend WithEvents CopyUpMap1_3to2 As System.Windows.Forms.Button
     Friend WithEvents CopyMap1ToMap2 As System.Windows.Forms.Button
-    Friend WithEvents CopyUpMap1_4to5 As System.Windows.Forms.Button
-    Friend WithEvents CopyDownMap1_4to3 As System.Windows.Forms.Button
-    Friend WithEvents CopyDownMap1_5to4 As System.Windows.Forms.Button
+    Friend WithEvents CopyUpMap1_2to1 As System.Windows.Forms.Button
+    Friend WithEvents CopyDownMap1_2to3 As System.Windows.Forms.Button
+    Friend WithEvents CopyDownMap1_1to2 As System.Windows.Forms.Button
     Friend WithEvents TabControl As System.Windows.Forms.TabControl
     Friend WithEvents TestToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents IgnitionTestToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -76,11 +76,11 @@ Partial Public Class Form1
     Friend WithEvents ButtonIgn2Minus As System.Windows.Forms.Button
     Friend WithEvents Label35 As System.Windows.Forms.Label
     Friend WithEvents ButtonIgn2Plus As System.Windows.Forms.Button
-    Friend WithEvents CopyMap2ToMap2 As System.Windows.Forms.Button
-    Friend WithEvents CopyUpMap2_3to4 As System.Windows.Forms.Button
-    Friend WithEvents CopyUpMap2_4to5 As System.Windows.Forms.Button
-    Friend WithEvents CopyDownMap2_3to2 As System.Windows.Forms.Button
-    Friend WithEvents CopyDownMap2_5to4 As System.Windows.Forms.Button
+    Friend WithEvents CopyMap2ToMap1 As System.Windows.Forms.Button
+    Friend WithEvents CopyUpMap2_3to2 As System.Windows.Forms.Button
+    Friend WithEvents CopyUpMap2_2to1 As System.Windows.Forms.Button
+    Friend WithEvents CopyDownMap2_2to3 As System.Windows.Forms.Button
+    Friend WithEvents CopyDownMap2_1to2 As System.Windows.Forms.Button
     Friend WithEvents ChartMap2 As System.Windows.Forms.DataVisualization.Charting.Chart
     Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
     Friend WithEvents PanelPJ2 As System.Windows.Forms.Panel

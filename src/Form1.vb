@@ -604,19 +604,19 @@ updateStatus:
         MapControlMod.AngleLineDec(Me.Ign1AngleCh3, NrOfControls, 0)
     End Sub
 
-    Private Sub CopyDownMap1_5to4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyDownMap1_5to4.Click
+    Private Sub CopyDownMap1_1to2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyDownMap1_1to2.Click
         MapControlMod.AngleLineCopy(Me.Ign1AngleCh1, Me.Ign1AngleCh2, NrOfControls)
     End Sub
 
-    Private Sub CopyDownMap1_4to3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyDownMap1_4to3.Click
+    Private Sub CopyDownMap1_2to3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyDownMap1_2to3.Click
         MapControlMod.AngleLineCopy(Me.Ign1AngleCh2, Me.Ign1AngleCh3, NrOfControls)
     End Sub
 
-    Private Sub CopyUpMap1_1to2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyUpMap1_1to2.Click
+    Private Sub CopyUpMap1_3to2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyUpMap1_3to2.Click
         MapControlMod.AngleLineCopy(Me.Ign1AngleCh3, Me.Ign1AngleCh2, NrOfControls)
     End Sub
 
-    Private Sub CopyUpMap1_4to5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyUpMap1_4to5.Click
+    Private Sub CopyUpMap1_2to1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyUpMap1_2to1.Click
         MapControlMod.AngleLineCopy(Me.Ign1AngleCh2, Me.Ign1AngleCh1, NrOfControls)
     End Sub
 
@@ -664,23 +664,23 @@ updateStatus:
         MapControlMod.AngleLineDec(Me.Ign2AngleCh3, NrOfControls, 0)
     End Sub
 
-    Private Sub CopyDownMap2_5to4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyDownMap2_5to4.Click
+    Private Sub CopyDownMap2_1to2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyDownMap2_1to2.Click
         MapControlMod.AngleLineCopy(Me.Ign2AngleCh1, Me.Ign2AngleCh2, NrOfControls)
     End Sub
 
-    Private Sub CopyDownMap2_3to2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyDownMap2_3to2.Click
+    Private Sub CopyDownMap2_2to3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyDownMap2_2to3.Click
         MapControlMod.AngleLineCopy(Me.Ign2AngleCh2, Me.Ign2AngleCh3, NrOfControls)
     End Sub
 
-    Private Sub CopyUpMap2_3to4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyUpMap2_3to4.Click
+    Private Sub CopyUpMap2_3to2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyUpMap2_3to2.Click
         MapControlMod.AngleLineCopy(Me.Ign2AngleCh3, Me.Ign2AngleCh2, NrOfControls)
     End Sub
 
-    Private Sub CopyUpMap2_4to5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyUpMap2_4to5.Click
+    Private Sub CopyUpMap2_2to1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyUpMap2_2to1.Click
         MapControlMod.AngleLineCopy(Me.Ign2AngleCh2, Me.Ign2AngleCh1, NrOfControls)
     End Sub
 
-    Private Sub CopyMap2ToMap2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyMap2ToMap2.Click
+    Private Sub CopyMap2ToMap1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyMap2ToMap1.Click
         ' Same calls as CopyMap1ToMap2, with the two maps swapped.
         MapControlMod.RpmLineCopy(Me.Ign2Rpm, Me.Ign1Rpm, NrOfControls)
         MapControlMod.AngleLineCopy(Me.Ign2AngleCh1, Me.Ign1AngleCh1, NrOfControls)

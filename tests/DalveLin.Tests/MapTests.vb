@@ -45,9 +45,9 @@ Public Class MapTests
         Fill(f.Ign1AngleCh1, 11D)
         Fill(f.Ign1AngleCh2, 22D)
         Fill(f.Ign1AngleCh3, 33D)
-        f.CopyUpMap1_1to2.PerformClick()
+        f.CopyUpMap1_3to2.PerformClick()
         Assert.Equal(33D, Angle(f.Ign1AngleCh2, 20).Value)
-        f.CopyDownMap1_5to4.PerformClick()
+        f.CopyDownMap1_1to2.PerformClick()
         Assert.Equal(11D, Angle(f.Ign1AngleCh2, 20).Value)
 
         DirectCast(f.Ign1Rpm.Rpm(20), NumericUpDown).Value = 19500D
@@ -59,7 +59,7 @@ Public Class MapTests
 
         f.TabControl.SelectedTab = f.TabIgnMap2
         Fill(f.Ign2AngleCh1, 44D)
-        f.CopyMap2ToMap2.PerformClick()
+        f.CopyMap2ToMap1.PerformClick()
         Assert.Equal(44D, Angle(f.Ign1AngleCh1, 10).Value)
     End Sub
 
