@@ -34,11 +34,11 @@ Partial Class Form1
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
-        Me.TextBoxFTconnect = New System.Windows.Forms.Label()
+        Me.LabelFTconnect = New System.Windows.Forms.Label()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
-        Me.TextBoxAVRconnect = New System.Windows.Forms.Label()
+        Me.LabelAVRconnect = New System.Windows.Forms.Label()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
-        Me.TextBoxSoftwareVer = New System.Windows.Forms.Label()
+        Me.LabelSoftwareVer = New System.Windows.Forms.Label()
         Me.GroupBox4 = New System.Windows.Forms.GroupBox()
         Me.ButtonProgram = New System.Windows.Forms.Button()
         Me.LabelProgram = New System.Windows.Forms.Label()
@@ -207,7 +207,7 @@ Partial Class Form1
         Me.Label8 = New System.Windows.Forms.Label()
         Me.PanelGpoLeft = New System.Windows.Forms.Panel()
         Me.LabelGpoLeft = New System.Windows.Forms.Label()
-        Me.PanelGpoRigh = New System.Windows.Forms.Panel()
+        Me.PanelGpoRight = New System.Windows.Forms.Panel()
         Me.LabelGpoRight = New System.Windows.Forms.Label()
         Me.Panel6 = New System.Windows.Forms.Panel()
         Me.PanelGpoCenter = New System.Windows.Forms.Panel()
@@ -385,7 +385,7 @@ Partial Class Form1
         Me.PanelPJ2.SuspendLayout()
         CType(Me.GpoRpm2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.PanelGpoLeft.SuspendLayout()
-        Me.PanelGpoRigh.SuspendLayout()
+        Me.PanelGpoRight.SuspendLayout()
         Me.PanelGpoCenter.SuspendLayout()
         CType(Me.GpoRpm1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox9.SuspendLayout()
@@ -514,20 +514,20 @@ Partial Class Form1
         '
         Me.OpenFileDialog1.FileName = "OpenFileDialog1"
         '
-        'TextBoxFTconnect
+        'LabelFTconnect
         '
-        Me.TextBoxFTconnect.BackColor = System.Drawing.Color.Salmon
-        Me.TextBoxFTconnect.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.TextBoxFTconnect.Location = New System.Drawing.Point(14, NrOfControls)
-        Me.TextBoxFTconnect.Name = "TextBoxFTconnect"
-        Me.TextBoxFTconnect.Size = New System.Drawing.Size(100, NrOfControls)
-        Me.TextBoxFTconnect.TabIndex = 21
-        Me.TextBoxFTconnect.Text = "not connected"
-        Me.TextBoxFTconnect.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelFTconnect.BackColor = System.Drawing.Color.Salmon
+        Me.LabelFTconnect.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.LabelFTconnect.Location = New System.Drawing.Point(14, NrOfControls)
+        Me.LabelFTconnect.Name = "LabelFTconnect"
+        Me.LabelFTconnect.Size = New System.Drawing.Size(100, NrOfControls)
+        Me.LabelFTconnect.TabIndex = 21
+        Me.LabelFTconnect.Text = "not connected"
+        Me.LabelFTconnect.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'GroupBox2
         '
-        Me.GroupBox2.Controls.Add(Me.TextBoxFTconnect)
+        Me.GroupBox2.Controls.Add(Me.LabelFTconnect)
         Me.GroupBox2.ForeColor = System.Drawing.SystemColors.WindowText
         Me.GroupBox2.Location = New System.Drawing.Point(412, 29)
         Me.GroupBox2.Name = "GroupBox2"
@@ -536,20 +536,20 @@ Partial Class Form1
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "Programmer"
         '
-        'TextBoxAVRconnect
+        'LabelAVRconnect
         '
-        Me.TextBoxAVRconnect.BackColor = System.Drawing.Color.Salmon
-        Me.TextBoxAVRconnect.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.TextBoxAVRconnect.Location = New System.Drawing.Point(14, NrOfControls)
-        Me.TextBoxAVRconnect.Name = "TextBoxAVRconnect"
-        Me.TextBoxAVRconnect.Size = New System.Drawing.Size(100, NrOfControls)
-        Me.TextBoxAVRconnect.TabIndex = 21
-        Me.TextBoxAVRconnect.Text = "not connected"
-        Me.TextBoxAVRconnect.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelAVRconnect.BackColor = System.Drawing.Color.Salmon
+        Me.LabelAVRconnect.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.LabelAVRconnect.Location = New System.Drawing.Point(14, NrOfControls)
+        Me.LabelAVRconnect.Name = "LabelAVRconnect"
+        Me.LabelAVRconnect.Size = New System.Drawing.Size(100, NrOfControls)
+        Me.LabelAVRconnect.TabIndex = 21
+        Me.LabelAVRconnect.Text = "not connected"
+        Me.LabelAVRconnect.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'GroupBox3
         '
-        Me.GroupBox3.Controls.Add(Me.TextBoxAVRconnect)
+        Me.GroupBox3.Controls.Add(Me.LabelAVRconnect)
         Me.GroupBox3.ForeColor = System.Drawing.SystemColors.WindowText
         Me.GroupBox3.Location = New System.Drawing.Point(546, 29)
         Me.GroupBox3.Name = "GroupBox3"
@@ -558,19 +558,19 @@ Partial Class Form1
         Me.GroupBox3.TabStop = False
         Me.GroupBox3.Text = "Product"
         '
-        'TextBoxSoftwareVer
+        'LabelSoftwareVer
         '
-        Me.TextBoxSoftwareVer.BackColor = System.Drawing.Color.Gainsboro
-        Me.TextBoxSoftwareVer.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.TextBoxSoftwareVer.Location = New System.Drawing.Point(14, NrOfControls)
-        Me.TextBoxSoftwareVer.Name = "TextBoxSoftwareVer"
-        Me.TextBoxSoftwareVer.Size = New System.Drawing.Size(100, NrOfControls)
-        Me.TextBoxSoftwareVer.TabIndex = 21
-        Me.TextBoxSoftwareVer.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelSoftwareVer.BackColor = System.Drawing.Color.Gainsboro
+        Me.LabelSoftwareVer.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.LabelSoftwareVer.Location = New System.Drawing.Point(14, NrOfControls)
+        Me.LabelSoftwareVer.Name = "LabelSoftwareVer"
+        Me.LabelSoftwareVer.Size = New System.Drawing.Size(100, NrOfControls)
+        Me.LabelSoftwareVer.TabIndex = 21
+        Me.LabelSoftwareVer.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'GroupBox4
         '
-        Me.GroupBox4.Controls.Add(Me.TextBoxSoftwareVer)
+        Me.GroupBox4.Controls.Add(Me.LabelSoftwareVer)
         Me.GroupBox4.ForeColor = System.Drawing.SystemColors.WindowText
         Me.GroupBox4.Location = New System.Drawing.Point(680, 29)
         Me.GroupBox4.Name = "GroupBox4"
@@ -2356,7 +2356,7 @@ Partial Class Form1
         Me.PanelPJ2.Controls.Add(Me.Panel1)
         Me.PanelPJ2.Controls.Add(Me.Label8)
         Me.PanelPJ2.Controls.Add(Me.PanelGpoLeft)
-        Me.PanelPJ2.Controls.Add(Me.PanelGpoRigh)
+        Me.PanelPJ2.Controls.Add(Me.PanelGpoRight)
         Me.PanelPJ2.Controls.Add(Me.Panel6)
         Me.PanelPJ2.Controls.Add(Me.PanelGpoCenter)
         Me.PanelPJ2.Controls.Add(Me.GpoInvert)
@@ -2418,15 +2418,15 @@ Partial Class Form1
         Me.LabelGpoLeft.TabIndex = 0
         Me.LabelGpoLeft.Text = "OFF"
         '
-        'PanelGpoRigh
+        'PanelGpoRight
         '
-        Me.PanelGpoRigh.BackColor = System.Drawing.Color.SkyBlue
-        Me.PanelGpoRigh.Controls.Add(Me.LabelGpoRight)
-        Me.PanelGpoRigh.Location = New System.Drawing.Point(121, 35)
-        Me.PanelGpoRigh.Margin = New System.Windows.Forms.Padding(1)
-        Me.PanelGpoRigh.Name = "PanelGpoRigh"
-        Me.PanelGpoRigh.Size = New System.Drawing.Size(50, 29)
-        Me.PanelGpoRigh.TabIndex = 346
+        Me.PanelGpoRight.BackColor = System.Drawing.Color.SkyBlue
+        Me.PanelGpoRight.Controls.Add(Me.LabelGpoRight)
+        Me.PanelGpoRight.Location = New System.Drawing.Point(121, 35)
+        Me.PanelGpoRight.Margin = New System.Windows.Forms.Padding(1)
+        Me.PanelGpoRight.Name = "PanelGpoRight"
+        Me.PanelGpoRight.Size = New System.Drawing.Size(50, 29)
+        Me.PanelGpoRight.TabIndex = 346
         '
         'LabelGpoRight
         '
@@ -3330,8 +3330,8 @@ Partial Class Form1
         CType(Me.GpoRpm2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.PanelGpoLeft.ResumeLayout(False)
         Me.PanelGpoLeft.PerformLayout()
-        Me.PanelGpoRigh.ResumeLayout(False)
-        Me.PanelGpoRigh.PerformLayout()
+        Me.PanelGpoRight.ResumeLayout(False)
+        Me.PanelGpoRight.PerformLayout()
         Me.PanelGpoCenter.ResumeLayout(False)
         Me.PanelGpoCenter.PerformLayout()
         CType(Me.GpoRpm1, System.ComponentModel.ISupportInitialize).EndInit()
@@ -3475,7 +3475,7 @@ Partial Class Form1
     Friend WithEvents PageSetupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Panel6 As System.Windows.Forms.Panel
     Friend WithEvents PanelGpoCenter As System.Windows.Forms.Panel
-    Friend WithEvents PanelGpoRigh As System.Windows.Forms.Panel
+    Friend WithEvents PanelGpoRight As System.Windows.Forms.Panel
     Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
     Friend WithEvents PrintIgnitionMap1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PrintIgnitionMap2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

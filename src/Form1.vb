@@ -84,7 +84,7 @@ Partial Public Class Form1
         ' The file layout is device name, ';', the shown software version, ':', then the
         ' calibration text. The open handler splits at the first ';' and the first ':', so the
         ' device name must contain neither.
-        rd_text = "PDCIS-32T;" + Me.TextBoxSoftwareVer.Text + ":"
+        rd_text = "PDCIS-32T;" + Me.LabelSoftwareVer.Text + ":"
         rd_text += device_mod.CollectCalibration()
 
         If rd_text = Nothing Then
@@ -439,21 +439,21 @@ updateStatus:
             ' The File menu, and with it open and save, is available only while the adapter is
             ' connected.
             Me.FileToolStripMenuItem.Enabled = False
-            Me.TextBoxFTconnect.BackColor = Color.Salmon
-            Me.TextBoxFTconnect.Text = "not connected"
+            Me.LabelFTconnect.BackColor = Color.Salmon
+            Me.LabelFTconnect.Text = "not connected"
         End If
 
         If (ftConnectStatus = 1) Then
             Me.FileToolStripMenuItem.Enabled = True
-            Me.TextBoxFTconnect.BackColor = Color.LightGreen
-            Me.TextBoxFTconnect.Text = "connected"
+            Me.LabelFTconnect.BackColor = Color.LightGreen
+            Me.LabelFTconnect.Text = "connected"
         End If
 
         If (avrConnectStatus = 0) Then
-            Me.TextBoxAVRconnect.BackColor = Color.Salmon
-            Me.TextBoxAVRconnect.Text = "not connected"
-            Me.TextBoxSoftwareVer.BackColor = Color.Gainsboro
-            Me.TextBoxSoftwareVer.Text = ""
+            Me.LabelAVRconnect.BackColor = Color.Salmon
+            Me.LabelAVRconnect.Text = "not connected"
+            Me.LabelSoftwareVer.BackColor = Color.Gainsboro
+            Me.LabelSoftwareVer.Text = ""
             Me.ButtonRead.Enabled = False
             Me.ButtonProgram.Enabled = False
             AvrDeviceVerTxt = ""
@@ -465,24 +465,24 @@ updateStatus:
         End If
 
         If (avrConnectStatus = 1) Then
-            Me.TextBoxAVRconnect.BackColor = Color.SkyBlue
+            Me.LabelAVRconnect.BackColor = Color.SkyBlue
             ' Read and Program are enabled only for a device reporting this name; any other name
             ' shows "not supported". This runs on every tick, so it also undoes
             ' EnableAllFunctions(True) for an unsupported device.
             If AvrDeviceVerTxt = "PDCIS-32T" Then
-                Me.TextBoxAVRconnect.Text = AvrDeviceVerTxt
+                Me.LabelAVRconnect.Text = AvrDeviceVerTxt
                 Me.ButtonRead.Enabled = True
                 Me.ButtonProgram.Enabled = True
             End If
 
             If Not (AvrDeviceVerTxt = "PDCIS-32T") Then
-                Me.TextBoxAVRconnect.Text = "not supported"
+                Me.LabelAVRconnect.Text = "not supported"
                 Me.ButtonRead.Enabled = False
                 Me.ButtonProgram.Enabled = False
             End If
 
-            Me.TextBoxSoftwareVer.BackColor = Color.SkyBlue
-            Me.TextBoxSoftwareVer.Text = AvrSoftwareVer
+            Me.LabelSoftwareVer.BackColor = Color.SkyBlue
+            Me.LabelSoftwareVer.Text = AvrSoftwareVer
         End If
 
     End Sub 'end of Timer1_Tick
@@ -758,7 +758,7 @@ updateStatus:
         If GpoInvert.Checked Then
             PanelGpoLeft.BackColor = Color.Salmon
             PanelGpoCenter.BackColor = Color.SkyBlue
-            PanelGpoRigh.BackColor = Color.Salmon
+            PanelGpoRight.BackColor = Color.Salmon
 
             LabelGpoLeft.Text = "ON"
             LabelGpoCenter.Text = "OFF"
@@ -767,7 +767,7 @@ updateStatus:
         Else
             PanelGpoLeft.BackColor = Color.SkyBlue
             PanelGpoCenter.BackColor = Color.Salmon
-            PanelGpoRigh.BackColor = Color.SkyBlue
+            PanelGpoRight.BackColor = Color.SkyBlue
 
             LabelGpoLeft.Text = "OFF"
             LabelGpoCenter.Text = "ON"

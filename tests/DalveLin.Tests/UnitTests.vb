@@ -9,21 +9,21 @@ Public Class UnitTests
     Private Shared Function Reconnect(ByVal f As Form1) As Boolean
         ftConnectStatus = 0
         avrConnectStatus = 0
-        Return PumpUntil(Function() avrConnectStatus = 1 AndAlso f.TextBoxAVRconnect.Text = "PDCIS-32T")
+        Return PumpUntil(Function() avrConnectStatus = 1 AndAlso f.LabelAVRconnect.Text = "PDCIS-32T")
     End Function
 
     <Fact>
     Public Sub StatusShowsTheConnectedUnitOrNoAdapter()
         Dim f = MainForm()
-        Assert.True(PumpUntil(Function() f.TextBoxAVRconnect.Text = "PDCIS-32T"))
-        Assert.Equal("connected", f.TextBoxFTconnect.Text)
-        Assert.Equal("1.3", f.TextBoxSoftwareVer.Text)
+        Assert.True(PumpUntil(Function() f.LabelAVRconnect.Text = "PDCIS-32T"))
+        Assert.Equal("connected", f.LabelFTconnect.Text)
+        Assert.Equal("1.3", f.LabelSoftwareVer.Text)
         Assert.True(f.ButtonRead.Enabled AndAlso f.ButtonProgram.Enabled AndAlso f.FileToolStripMenuItem.Enabled)
 
         Environment.SetEnvironmentVariable("FTD2XX_STUB_ABSENT", "1")
         Try
-            Assert.True(PumpUntil(Function() f.TextBoxFTconnect.Text = "not connected"))
-            Assert.Equal("not connected", f.TextBoxAVRconnect.Text)
+            Assert.True(PumpUntil(Function() f.LabelFTconnect.Text = "not connected"))
+            Assert.Equal("not connected", f.LabelAVRconnect.Text)
             Assert.False(f.ButtonRead.Enabled OrElse f.ButtonProgram.Enabled OrElse f.FileToolStripMenuItem.Enabled)
         Finally
             Environment.SetEnvironmentVariable("FTD2XX_STUB_ABSENT", Nothing)
