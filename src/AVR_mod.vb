@@ -61,7 +61,7 @@ Module AVR_mod
     ' The three FT_GetStatus results: bytes waiting to be read, bytes waiting to be sent, events.
     Public rxSize As Integer
     Public txSize As Integer
-    Public bW As Integer
+    Public eventStatus As Integer
     ' cnt is the byte count of the last FT_Read, and rxData holds those bytes, ACK first.
     Public cnt As Integer
     Public rxData(256) As Byte

@@ -55,8 +55,8 @@ Partial Public Class Form1
         ' Setting index 0 raises GpoType_SelectedIndexChanged, which disables PanelPJ2 at start.
         Me.GpoType.SelectedIndex = 0
 
-        ChartMode.ChartInit()
-        ChartMode.DrawChart()
+        ChartMod.ChartInit()
+        ChartMod.DrawChart()
 
         ' Only controls placed directly on the form get this handler. Controls inside group boxes
         ' or tabs do not redraw the chart when clicked.
@@ -391,7 +391,7 @@ readExit:
 
         Else
 
-            If (FT_GetStatus(ftHandle, rxSize, txSize, bW) <> 0) Then
+            If (FT_GetStatus(ftHandle, rxSize, txSize, eventStatus) <> 0) Then
                 ftConnectStatus = 0
                 avrConnectStatus = 0
                 GoTo updateStatus
@@ -551,18 +551,18 @@ updateStatus:
 
     Private Sub Form1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         e.Handled = True
-        ChartMode.DrawChart()
+        ChartMod.DrawChart()
     End Sub
 
     Private Sub ClickHandler(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
-        ChartMode.DrawChart()
+        ChartMod.DrawChart()
     End Sub
 
-    Private Sub TextBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Enter Then
             MsgBox("enter key pressd ")
         End If
-        ChartMode.DrawChart()
+        ChartMod.DrawChart()
     End Sub
 
     Private Sub ButtonIgn1Plus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonIgn1Plus.Click
@@ -707,7 +707,7 @@ updateStatus:
 
         Dim ign As ClassDrawIgnMap
         Dim x As NumericUpDown
-        Dim value, prev_value As Integer
+        Dim value, next_value As Integer
         Dim icnt As Byte = 0
 
         ign = Ign1Rpm
@@ -716,8 +716,8 @@ updateStatus:
             x = ign.Rpm(i)
             value = Convert.ToInt32(x.Value)
             x = ign.Rpm(i + 1)
-            prev_value = Convert.ToInt32(x.Value)
-            If (value >= prev_value) Then
+            next_value = Convert.ToInt32(x.Value)
+            If (value >= next_value) Then
                 icnt = 1
                 Exit For
             End If
@@ -734,7 +734,7 @@ updateStatus:
 
         Dim ign As ClassDrawIgnMap
         Dim x As NumericUpDown
-        Dim value, prev_value As Integer
+        Dim value, next_value As Integer
         Dim icnt As Byte = 0
 
         ign = Ign2Rpm
@@ -743,8 +743,8 @@ updateStatus:
             x = ign.Rpm(i)
             value = Convert.ToInt32(x.Value)
             x = ign.Rpm(i + 1)
-            prev_value = Convert.ToInt32(x.Value)
-            If (value >= prev_value) Then
+            next_value = Convert.ToInt32(x.Value)
+            If (value >= next_value) Then
                 icnt = 1
                 Exit For
             End If

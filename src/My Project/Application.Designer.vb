@@ -2,7 +2,7 @@ Namespace My
 
     ''' <summary>
     ''' The program's start: the compiler's My template gives this class its Main, and the
-    ''' application shows Form1's default instance, the one that ChartMode and device_mod use.
+    ''' application shows Form1's default instance, the one that ChartMod and device_mod use.
     ''' </summary>
     Partial Friend Class MyApplication
 

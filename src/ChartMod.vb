@@ -1,7 +1,7 @@
 Imports System.Windows.Forms.DataVisualization
 Imports System.Windows.Forms.DataVisualization.Charting
 
-Module ChartMode
+Module ChartMod
 
     ''' <summary>
     ''' Run once, after Form1's charts exist and before DrawChart. Each chart must already hold one
