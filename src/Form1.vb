@@ -84,7 +84,7 @@ Partial Public Class Form1
         ' The file layout is device name, ';', the shown software version, ':', then the
         ' calibration text. The open handler splits at the first ';' and the first ':', so the
         ' device name must contain neither.
-        rd_text = "PDCIS-32T;" + Me.LabelSoftwareVer.Text + ":"
+        rd_text = DEVICE_NAME + ";" + Me.LabelSoftwareVer.Text + ":"
         rd_text += device_mod.CollectCalibration()
 
         If rd_text = Nothing Then
@@ -159,7 +159,7 @@ Partial Public Class Form1
 
         ' This name must match the one the save handler writes and the one the timer requires from
         ' the device.
-        If ReadFileName <> "PDCIS-32T" Then
+        If ReadFileName <> DEVICE_NAME Then
             MsgBox("Incompatible data!", MsgBoxStyle.OkOnly, "Error!")
             Exit Sub
         End If
@@ -231,18 +231,18 @@ Partial Public Class Form1
 
             Call AVR_WriteEeprom(eepromdata(writeByteAddress))
 
-            If comErr = 0 Then
+            If comErr = comResult.OK Then
                 writeByteAddress += 1
                 verify = 0
             Else
 
                 ' verify counts consecutive failures on one byte and is reset by each success. The
-                ' third failure in a row ends the loop with comErr set to 1.
+                ' third failure in a row ends the loop with comErr set to ERR.
                 Call AVR_SetAddress(writeByteAddress + 0)
                 verify += 1
 
                 If verify = 3 Then
-                    comErr = 1
+                    comErr = comResult.ERR
                     Exit While
                 End If
 
@@ -255,7 +255,7 @@ Partial Public Class Form1
 
         End While
 
-        If comErr = 1 Then
+        If comErr = comResult.ERR Then
             GoTo programResult
         End If
 
@@ -265,20 +265,20 @@ Partial Public Class Form1
 
         ' The device is read back and compared with the string it was written from. New settings
         ' are applied only on a match; otherwise the run is reported as an error.
-        If s_text = Func_mod.ReadAllEep(349) Then
+        If s_text = Func_mod.ReadAllEep(LAST_AVR_ADDR) Then
             Call AVR_ApplyNewSettings()
         Else
-            comErr = 1
+            comErr = comResult.ERR
         End If
 
 programResult:
 
-        If comErr = 0 Then
+        If comErr = comResult.OK Then
             LabelProgram.BackColor = Color.LightGreen
             LabelProgram.Text = "ok"
         End If
 
-        If comErr = 1 Then
+        If comErr = comResult.ERR Then
             LabelProgram.BackColor = Color.Salmon
             LabelProgram.Text = "error"
         End If
@@ -312,9 +312,9 @@ programExit:
         LabelRead.Text = "reading"
         Application.DoEvents()
 
-        sV = Func_mod.ReadAllEep(349)
+        sV = Func_mod.ReadAllEep(LAST_AVR_ADDR)
 
-        If comErr = 1 Then
+        If comErr = comResult.ERR Then
             GoTo ftreaderror
         End If
 
@@ -324,11 +324,11 @@ programExit:
 
         ' A second read must return the same text as the first; otherwise the read counts as an
         ' error.
-        If Not sV = Func_mod.ReadAllEep(349) Then
-            comErr = 1
+        If Not sV = Func_mod.ReadAllEep(LAST_AVR_ADDR) Then
+            comErr = comResult.ERR
         End If
 
-        If comErr = 1 Then
+        If comErr = comResult.ERR Then
             GoTo ftreaderror
         End If
 
@@ -343,7 +343,7 @@ programExit:
 
 ftreaderror:
 
-        If comErr = 1 Then
+        If comErr = comResult.ERR Then
             LabelRead.BackColor = Color.Salmon
             LabelRead.Text = "error"
         End If
@@ -385,7 +385,7 @@ readExit:
 
             Call AVR_FT_Connect()
 
-            If comErr = 1 Then
+            If comErr = comResult.ERR Then
                 GoTo updateStatus
             End If
 
@@ -405,7 +405,7 @@ readExit:
 
             Call AVR_TestCom()
 
-            If (comErr = 0) Then
+            If (comErr = comResult.OK) Then
                 avrConnectStatus = 1
             Else
                 avrConnectStatus = 0
@@ -414,7 +414,7 @@ readExit:
 
             Call AVR_ReadDeviceIdent()
 
-            If (comErr = 0) Then
+            If (comErr = comResult.OK) Then
                 avrConnectStatus = 1
             Else
                 avrConnectStatus = 0
@@ -427,7 +427,7 @@ readExit:
         ' connected on the next tick.
         Call AVR_TestCom()
 
-        If comErr = 0 Then
+        If comErr = comResult.OK Then
             avrConnectStatus = 1
         Else
             avrConnectStatus = 0
@@ -469,13 +469,13 @@ updateStatus:
             ' Read and Program are enabled only for a device reporting this name; any other name
             ' shows "not supported". This runs on every tick, so it also undoes
             ' EnableAllFunctions(True) for an unsupported device.
-            If AvrDeviceVerTxt = "PDCIS-32T" Then
+            If AvrDeviceVerTxt = DEVICE_NAME Then
                 Me.LabelAVRconnect.Text = AvrDeviceVerTxt
                 Me.ButtonRead.Enabled = True
                 Me.ButtonProgram.Enabled = True
             End If
 
-            If Not (AvrDeviceVerTxt = "PDCIS-32T") Then
+            If Not (AvrDeviceVerTxt = DEVICE_NAME) Then
                 Me.LabelAVRconnect.Text = "not supported"
                 Me.ButtonRead.Enabled = False
                 Me.ButtonProgram.Enabled = False

@@ -17,19 +17,19 @@ Public Class FormMonitor
 Repeat1:
         AVR_SetAddress(0)
 
-        If comErr = 1 Then
+        If comErr = comResult.ERR Then
             GoTo ComError1
         End If
 
         line1 = Avr_ReadData()
 
-        If comErr = 1 Then
+        If comErr = comResult.ERR Then
             GoTo ComError1
         End If
         ' Two reads are joined into one 16-bit value, which is why the two-read addresses step by
         ' two.
         line1 = line1 + Avr_ReadData()
-        If comErr = 1 Then
+        If comErr = comResult.ERR Then
             GoTo ComError1
         End If
         LabelRpm.Text = Convert16StrToDec(line1)
@@ -38,11 +38,11 @@ Repeat1:
 
         line1 = Avr_ReadData()
 
-        If comErr = 1 Then
+        If comErr = comResult.ERR Then
             GoTo ComError1
         End If
         line1 = line1 + Avr_ReadData()
-        If comErr = 1 Then
+        If comErr = comResult.ERR Then
             GoTo ComError1
         End If
         ' The device value is in tenths of a degree, so a raw 255 shows as 25.5.
@@ -53,7 +53,7 @@ Repeat1:
         AVR_SetAddress(6)
         line1 = Avr_ReadData()
 
-        If comErr = 1 Then
+        If comErr = comResult.ERR Then
             GoTo ComError1
         End If
         linenum = ConvertStrToDec(line1)
@@ -73,7 +73,7 @@ Repeat1:
         AVR_SetAddress(10)
         line1 = Avr_ReadData()
 
-        If comErr = 1 Then
+        If comErr = comResult.ERR Then
             GoTo ComError1
         End If
         linenum = ConvertStrToDec(line1)
@@ -88,7 +88,7 @@ Repeat1:
         AVR_SetAddress(11)
         line1 = Avr_ReadData()
 
-        If comErr = 1 Then
+        If comErr = comResult.ERR Then
             GoTo ComError1
         End If
         linenum = ConvertStrToDec(line1)
@@ -100,7 +100,7 @@ Repeat1:
         AVR_SetAddress(13)
         line1 = Avr_ReadData()
 
-        If comErr = 1 Then
+        If comErr = comResult.ERR Then
             GoTo ComError1
         End If
 
@@ -118,11 +118,11 @@ Repeat1:
 
         line1 = Avr_ReadData()
 
-        If comErr = 1 Then
+        If comErr = comResult.ERR Then
             GoTo ComError1
         End If
         line1 = line1 + Avr_ReadData()
-        If comErr = 1 Then
+        If comErr = comResult.ERR Then
             GoTo ComError1
         End If
         temp = Convert16StrToDec(line1) / 10
@@ -133,11 +133,11 @@ Repeat1:
 
         line1 = Avr_ReadData()
 
-        If comErr = 1 Then
+        If comErr = comResult.ERR Then
             GoTo ComError1
         End If
         line1 = line1 + Avr_ReadData()
-        If comErr = 1 Then
+        If comErr = comResult.ERR Then
             GoTo ComError1
         End If
         temp = Convert16StrToDec(line1) / 10

@@ -45,7 +45,7 @@ Module device_mod
 
         ' If an error occurs, the function returns the characters read so far. That can be an
         ' empty or partial description.
-        AVR_SetAddress(0)
+        AVR_SetAddress(DESCRIPTION_ADDR)
 
         If comErr = comResult.ERR Then GoTo exiting
 
@@ -221,9 +221,7 @@ exiting:
 
     Function GetDeviceName(ByVal Device As UInteger) As String
         Select Case Device
-            ' This literal has the same value as DEVICE_CODE, but it does not follow that
-            ' constant. If DEVICE_CODE changes, this must change too.
-            Case &H1B2
+            Case DEVICE_CODE
                 GetDeviceName = DEVICE_NAME
                 Exit Function
             Case Else
