@@ -380,9 +380,6 @@ Public Class ClassDrawIgnMap
     Public Sub DrawPointLabel(ByVal forma As GroupBox, ByVal left As Integer, ByVal top As Integer, ByVal NrOfControls As Integer)
         ' Creates the point number labels
         Dim i As Integer
-        ' Creates text string with counter for label
-        Dim NumberString As String
-        NumberString = ""
         For i = 0 To NrOfControls - 1
             Dim labelNumber As New Label
 
@@ -393,8 +390,7 @@ Public Class ClassDrawIgnMap
             labelNumber.Left = left + i * componentWidth
             labelNumber.Top = top
             labelNumber.TextAlign = ContentAlignment.MiddleCenter
-            NumberString = CStr(i + 1)
-            labelNumber.Text = NumberString
+            labelNumber.Text = CStr(i + 1)
 
             ' add control to the form and make it visible.
             forma.Controls.Add(labelNumber)

@@ -238,7 +238,7 @@ Partial Public Class Form1
 
                 ' verify counts consecutive failures on one byte and is reset by each success. The
                 ' third failure in a row ends the loop with comErr set to ERR.
-                Call AVR_SetAddress(writeByteAddress + 0)
+                Call AVR_SetAddress(writeByteAddress)
                 verify += 1
 
                 If verify = 3 Then
