@@ -118,7 +118,7 @@ Partial Public Class Form1
 
         Dim wr_text As String = ""
         Dim ii As UInt32
-        Dim ReadFileName As String
+        Dim ReadDeviceName As String
         Me.OpenFileDialog1.FileName = "*.zee"
 
         With Me.OpenFileDialog1
@@ -155,11 +155,11 @@ Partial Public Class Form1
             Exit Sub
         End Try
 
-        ReadFileName = wr_text.Substring(0, ii)
+        ReadDeviceName = wr_text.Substring(0, ii)
 
         ' This name must match the one the save handler writes and the one the timer requires from
         ' the device.
-        If ReadFileName <> DEVICE_NAME Then
+        If ReadDeviceName <> DEVICE_NAME Then
             MsgBox("Incompatible data!", MsgBoxStyle.OkOnly, "Error!")
             Exit Sub
         End If
